@@ -160,6 +160,7 @@ Friend Class Form1
     End Sub
 
     Sub stprrmissions()
+        On Error Resume Next ' Windows ACLs are not supported on every platform.
         Dim Nasadster As String = "C:\Program Files\LORVAVEX One"
         If wnvrsn.Text.ToString = 64.ToString Then
             Nasadster = ("C:\Program Files (x86)\LORVAVEX One")
