@@ -380,7 +380,7 @@ errFailure:
                     Dim amtoust As Integer
                     CallBack = Len(fil.ToString)
 
-                    alenbak = InStrRev(fil, "\")
+                    alenbak = InStrRev(fil, IO.Path.DirectorySeparatorChar)
                     amtoust = CallBack - alenbak
                     ListBox2.Items.Add(Microsoft.VisualBasic.Right(fil, amtoust))
 
@@ -395,7 +395,7 @@ errFailure:
 
     Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If floater.clozingCheckBox.CheckState = CheckState.Checked Then
-            Shell(Application.StartupPath & "\LORVAVEX One.exe", AppWinStyle.NormalFocus)
+            Shell(IO.Path.Combine(Application.StartupPath, "LORVAVEX One.exe"), AppWinStyle.NormalFocus)
             Application.DoEvents()
             End
         Else
@@ -561,7 +561,7 @@ errFailure:
 
 
             nFileLen = Len(strFilePath)
-            nFilePos = InStrRev(strFilePath, "\")
+            nFilePos = InStrRev(strFilePath, IO.Path.DirectorySeparatorChar)
             nFileLen = nFileLen - nFilePos
             strFileName = Microsoft.VisualBasic.Right(strFilePath, nFileLen)
             Dim sds As Integer = ListBox4.Items.Add(strFileName)
@@ -728,6 +728,7 @@ ErrorHandler:
         myCount = 0
         Dim dirstr As String = browse.Text.ToString
         showsaveraray = (IO.Directory.GetFileSystemEntries(dirstr.ToString))
+        Array.Sort(showsaveraray) ' in name order, as Windows lists them
         Dim validfiles As String
         validfiles = "bmp cut dcx dds ico gif jpg lbm lif mdl pcd pcx pic png pnm psd psp raw sgi tga tif wal act pal hdr BMP CUT DCX DDS ICO GIF JPEG LBM LIF MDL PCD PCX PIC PNG PNM PSD PSP RAW SGI TGA TIF WAL ACT PAL iff IFF peg PEG"
         Dim ABBREV, JigJig As String
@@ -760,44 +761,44 @@ ErrorHandler:
             If paidbox.CheckState = CheckState.Unchecked Then
                 For Each myName In showsaveraray
 
-                    If wnvrsn.Text = 32.ToString And showsaveraray(0).ToString <> "C:\Program Files\LORVAVEX One\Pictures\1.jpg" Then
+                    If wnvrsn.Text = 32.ToString And showsaveraray(0).ToString <> IO.Path.Combine("C:\Program Files\LORVAVEX One\Pictures", "1.jpg") Then
                         MsgBox("File list not found!", MsgBoxStyle.Exclamation)
                         End
                     End If
-                    If wnvrsn.Text = 32.ToString And showsaveraray(1).ToString <> "C:\Program Files\LORVAVEX One\Pictures\2.jpg" Then
+                    If wnvrsn.Text = 32.ToString And showsaveraray(1).ToString <> IO.Path.Combine("C:\Program Files\LORVAVEX One\Pictures", "2.jpg") Then
                         MsgBox("File list not found!", MsgBoxStyle.Exclamation)
                         End
                     End If
-                    If wnvrsn.Text = 32.ToString And showsaveraray(2).ToString <> "C:\Program Files\LORVAVEX One\Pictures\3.jpg" Then
+                    If wnvrsn.Text = 32.ToString And showsaveraray(2).ToString <> IO.Path.Combine("C:\Program Files\LORVAVEX One\Pictures", "3.jpg") Then
                         MsgBox("File list not found!", MsgBoxStyle.Exclamation)
                         End
                     End If
-                    If wnvrsn.Text = 32.ToString And showsaveraray(3).ToString <> "C:\Program Files\LORVAVEX One\Pictures\4.jpg" Then
+                    If wnvrsn.Text = 32.ToString And showsaveraray(3).ToString <> IO.Path.Combine("C:\Program Files\LORVAVEX One\Pictures", "4.jpg") Then
                         MsgBox("File list not found!", MsgBoxStyle.Exclamation)
                         End
                     End If
-                    If wnvrsn.Text = 32.ToString And showsaveraray(4).ToString <> "C:\Program Files\LORVAVEX One\Pictures\5.jpg" Then
+                    If wnvrsn.Text = 32.ToString And showsaveraray(4).ToString <> IO.Path.Combine("C:\Program Files\LORVAVEX One\Pictures", "5.jpg") Then
                         MsgBox("File list not found!", MsgBoxStyle.Exclamation)
                         End
                     End If
 
-                    If wnvrsn.Text = 64.ToString And showsaveraray(0).ToString <> "C:\Program Files (x86)\LORVAVEX One\Pictures\1.jpg" Then
+                    If wnvrsn.Text = 64.ToString And showsaveraray(0).ToString <> IO.Path.Combine("C:\Program Files (x86)\LORVAVEX One\Pictures", "1.jpg") Then
                         MsgBox("File list not found!", MsgBoxStyle.Exclamation)
                         End
                     End If
-                    If wnvrsn.Text = 64.ToString And showsaveraray(1).ToString <> "C:\Program Files (x86)\LORVAVEX One\Pictures\2.jpg" Then
+                    If wnvrsn.Text = 64.ToString And showsaveraray(1).ToString <> IO.Path.Combine("C:\Program Files (x86)\LORVAVEX One\Pictures", "2.jpg") Then
                         MsgBox("File list not found!", MsgBoxStyle.Exclamation)
                         End
                     End If
-                    If wnvrsn.Text = 64.ToString And showsaveraray(2).ToString <> "C:\Program Files (x86)\LORVAVEX One\Pictures\3.jpg" Then
+                    If wnvrsn.Text = 64.ToString And showsaveraray(2).ToString <> IO.Path.Combine("C:\Program Files (x86)\LORVAVEX One\Pictures", "3.jpg") Then
                         MsgBox("File list not found!", MsgBoxStyle.Exclamation)
                         End
                     End If
-                    If wnvrsn.Text = 64.ToString And showsaveraray(3).ToString <> "C:\Program Files (x86)\LORVAVEX One\Pictures\4.jpg" Then
+                    If wnvrsn.Text = 64.ToString And showsaveraray(3).ToString <> IO.Path.Combine("C:\Program Files (x86)\LORVAVEX One\Pictures", "4.jpg") Then
                         MsgBox("File list not found!", MsgBoxStyle.Exclamation)
                         End
                     End If
-                    If wnvrsn.Text = 64.ToString And showsaveraray(4).ToString <> "C:\Program Files (x86)\LORVAVEX One\Pictures\5.jpg" Then
+                    If wnvrsn.Text = 64.ToString And showsaveraray(4).ToString <> IO.Path.Combine("C:\Program Files (x86)\LORVAVEX One\Pictures", "5.jpg") Then
                         MsgBox("File list not found!", MsgBoxStyle.Exclamation)
                         End
                     End If
@@ -814,7 +815,7 @@ ErrorHandler:
                 Dim amtoust As Integer
                 CallBack = Len(myName.ToString)
 
-                alenbak = InStrRev(myName, "\")
+                alenbak = InStrRev(myName, IO.Path.DirectorySeparatorChar)
                 amtoust = CallBack - alenbak
                 ListBox2.Items.Add(Microsoft.VisualBasic.Right(myName, amtoust))
 

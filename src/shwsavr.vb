@@ -124,14 +124,14 @@ Class shwsavr
                 Dim Sx As Integer
                 Dim itm As String
 
-                ' sLen = Length of File name   L = Last '\' character  Sx = String Left to copy.
-                sLen = Len(SaveFileDialog1.FileName) : L = InStrRev(SaveFileDialog1.FileName, "\") : Sx = sLen - L
+                ' sLen = Length of File name   L = Last separator character  Sx = String Left to copy.
+                sLen = Len(SaveFileDialog1.FileName) : L = InStrRev(SaveFileDialog1.FileName, Path.DirectorySeparatorChar) : Sx = sLen - L
                 sname = Microsoft.VisualBasic.Right(SaveFileDialog1.FileName, Sx)
 
                 ' The folder picked in the dialog is dropped and the file always goes into the
                 ' fixed Custom Lists folder. FileMode.Create overwrites an existing list of the
                 ' same name.
-                Dim fs As New FileStream("C:\Program Files\LORVAVEX One\Custom Lists\" & sname, FileMode.Create)
+                Dim fs As New FileStream(Path.Combine("C:\Program Files\LORVAVEX One\Custom Lists", sname), FileMode.Create)
                 Dim tw As New StreamWriter(fs)
                 For Each itm In Me.ListBox2.Items
                     tw.WriteLine(itm.ToString)
@@ -204,6 +204,10 @@ Class shwsavr
 
     End Sub
 
+    Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
+        Me.Close()
+    End Sub
+
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
 
     End Sub
@@ -238,13 +242,13 @@ Class shwsavr
 
                 ' Only the picked file's name is used, so a list chosen from any other folder is
                 ' looked up in the fixed Custom Lists folder.
-                selectedFile = "C:\Program Files\LORVAVEX One\Custom Lists\" & newFile.SafeFileName
+                selectedFile = Path.Combine("C:\Program Files\LORVAVEX One\Custom Lists", newFile.SafeFileName)
                 If Not File.Exists(selectedFile) Then
                     MsgBox("Can't find " & selectedFile.ToString & vbCr & "Please try again.")
                     Exit Sub
                 End If
 
-                reader = New StreamReader("C:\Program Files\LORVAVEX One\Custom Lists\" & newFile.SafeFileName)
+                reader = New StreamReader(Path.Combine("C:\Program Files\LORVAVEX One\Custom Lists", newFile.SafeFileName))
 
 Load_File:
                 ' Case Else lets any non-Cancel result reach here, but lines are read only on OK.
@@ -297,8 +301,8 @@ Load_File:
             pt = Itm
 
             slen = Len(pt.ToString)
-            ' Same last-backslash split as in saving: "C:\x\a.jpg" becomes "a.jpg".
-            L = InStrRev(pt, "\")
+            ' Same last-separator split as in saving: "C:\x\a.jpg" becomes "a.jpg".
+            L = InStrRev(pt, Path.DirectorySeparatorChar)
             Sx = slen - L
             msname = Microsoft.VisualBasic.Right(pt, Sx)
             Form1.ListBox2.Items.Add(msname)
