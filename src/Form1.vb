@@ -397,7 +397,7 @@ errFailure:
         If floater.clozingCheckBox.CheckState = CheckState.Checked Then
             Shell(IO.Path.Combine(Application.StartupPath, "LORVAVEX One.exe"), AppWinStyle.NormalFocus)
             Application.DoEvents()
-            End
+            System.Diagnostics.Process.GetCurrentProcess().Kill() ' As End, which hangs under Mono while Application.Exit raises this event.
         Else
             Dim Cancel As Boolean = e.Cancel ' Get current setting of Cancel property.
             Dim Msg As String
@@ -412,7 +412,7 @@ errFailure:
             If Response = MsgBoxResult.Yes Then
 
                 'End program if user clicks Yes button.
-                End      ' Terminate program.
+                System.Diagnostics.Process.GetCurrentProcess().Kill() ' Terminate program.
             End If
             If Response = MsgBoxResult.No Then
                 ' Prevent file from being closed if user clicks No button.

@@ -35,6 +35,7 @@ Module Program
         ' The licence server's address goes through a proxy on this machine that no one serves.
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:9")
         Environment.CurrentDirectory = here
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Registry.CurrentUser.DeleteSubKeyTree(UserKey, False)
         Return here
     End Function
 
