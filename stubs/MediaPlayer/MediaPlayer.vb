@@ -93,6 +93,10 @@ Namespace AxWMPLib
         Private Sub Play()
             If state = WMPLib.WMPPlayState.wmppsPlaying OrElse list.Items.Count = 0 Then Exit Sub
             If state = WMPLib.WMPPlayState.wmppsMediaEnded OrElse position >= list.Items.Count Then position = 0
+            PlayCurrent()
+        End Sub
+
+        Private Sub PlayCurrent()
             RaiseEvent MediaChange(Me, New _WMPOCXEvents_MediaChangeEvent)
             SetState(WMPLib.WMPPlayState.wmppsPlaying)
             clock.Start()
@@ -105,8 +109,7 @@ Namespace AxWMPLib
             If state = WMPLib.WMPPlayState.wmppsPlaying Then Exit Sub
             position += 1
             If position < list.Items.Count Then
-                state = WMPLib.WMPPlayState.wmppsStopped
-                Play()
+                PlayCurrent()
             Else
                 SetState(WMPLib.WMPPlayState.wmppsStopped)
             End If
