@@ -71,7 +71,8 @@ Friend Class Viewer
         imgPictures.Visible = False
         ' The first picture is item 0. This throws if the list is empty or the file is not an
         ' image.
-        img = Image.FromFile(usersfles.Items.Item(items).ToString)
+        ' A 32-bit copy, as Mono's PictureBox leaves a 24-bit picture blank at its own size.
+        img = New Bitmap(Image.FromFile(usersfles.Items.Item(items).ToString))
         imgPictures.Image = img
 
         imgPictures.Left = (Me.Width \ 2) - (imgPictures.Image.Width \ 2)
@@ -272,7 +273,7 @@ Friend Class Viewer
                 floater.indexcnt.Text = indexstr.ToString
                 ' The same index is used for ListBox1 and ListBox2, so ListBox2 must hold an entry
                 ' for every index in ListBox1.
-                img = Image.FromFile(CStr(Form1.ListBox1.Items.Item(indexstr)))
+                img = New Bitmap(Image.FromFile(CStr(Form1.ListBox1.Items.Item(indexstr))))
                 imgPictures.Image = img
 
                 imgPictures.Left = (Me.Width \ 2) - (imgPictures.Image.Width \ 2)

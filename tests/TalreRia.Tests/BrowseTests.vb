@@ -1,13 +1,14 @@
 Imports System.Drawing
 
 Public Class BrowseTests
-    ' A folder of pictures of the given sizes (by name) and a file that is no picture.
+    ' A folder of 24-bit colour pictures of the given sizes (by name) and a file that is no picture.
     Friend Shared Function PictureFolder(ByVal ParamArray pictures() As String) As String
         Dim folder = Path.Combine(Program.Folder, Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         For Each picture In pictures
             Dim size = Path.GetFileNameWithoutExtension(picture).Split("x"c)
-            Using image As New Bitmap(CInt(size(0)), CInt(size(1)))
+            Using image As New Bitmap(CInt(size(0)), CInt(size(1)), Imaging.PixelFormat.Format24bppRgb), colour = Graphics.FromImage(image)
+                colour.Clear(Color.DarkOrange)
                 image.Save(Path.Combine(folder, picture))
             End Using
         Next

@@ -20,11 +20,19 @@ Public Class SlideshowTests
         Return New Rectangle(CInt((screenSize.Width - size.Width) / 2), CInt((screenSize.Height - size.Height) / 2), size.Width, size.Height)
     End Function
 
+    ' The picture is where it belongs, and its colour reaches the screen at its centre.
     Private Shared Sub AssertShows(ByVal show As Viewer, ByVal main As Form1, ByVal index As Integer)
-        Dim expected = Image.FromFile(CStr(main.ListBox1.Items(index)))
+        Dim expected = New Bitmap(CStr(main.ListBox1.Items(index)))
         Assert.Equal(expected.Size, show.imgPictures.Image.Size)
         Assert.Equal(Fitted(expected.Size), show.imgPictures.Bounds)
         Assert.True(show.imgPictures.Visible)
+        Ui.Pump(300)
+        Using shot As New Bitmap(1, 1)
+            Using drawing = Graphics.FromImage(shot)
+                drawing.CopyFromScreen(show.imgPictures.PointToScreen(New Point(show.imgPictures.Width \ 2, show.imgPictures.Height \ 2)), Point.Empty, shot.Size)
+            End Using
+            Assert.Equal(expected.GetPixel(expected.Width \ 2, expected.Height \ 2).ToArgb(), shot.GetPixel(0, 0).ToArgb())
+        End Using
     End Sub
 
     <Fact>
