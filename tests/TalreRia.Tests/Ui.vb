@@ -65,7 +65,12 @@ Module Ui
                                        Console.WriteLine(said.Last())
                                        Dim answer = If(pending.Count > 0, pending.Dequeue(), "OK").Split("|"c)
                                        If answer.Length > 1 Then box.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = answer(1)
-                                       box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer(0)).PerformClick()
+                                       Dim gate = ThumbnailLock(box)
+                                       Try
+                                           box.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer(0)).PerformClick()
+                                       Finally
+                                           If gate IsNot Nothing Then Monitor.Exit(gate)
+                                       End Try
                                    Next
                                End Sub
         watch.Start()
@@ -75,5 +80,20 @@ Module Ui
             watch.Dispose()
         End Try
         Return said
+    End Function
+
+    ' Mono's file dialog makes its pictures' thumbnails on a thread that holds a lock while it
+    ' waits for this one, and Open or Save waits for that lock: a click in between never ends.
+    ' Takes the lock once that thread lets it go, so the click can only come after.
+    Private Function ThumbnailLock(ByVal box As Form) As Object
+        Dim hidden = BindingFlags.Instance Or BindingFlags.NonPublic
+        Dim view = box.Controls.Cast(Of Control)().FirstOrDefault(Function(c) c.GetType().Name = "MWFFileView")
+        If view Is Nothing Then Return Nothing
+        Do
+            Application.DoEvents()
+            Dim creator = view.GetType().GetField("thumbCreator", hidden).GetValue(view)
+            Dim gate = If(creator Is Nothing, New Object(), creator.GetType().GetField("lockobject", hidden).GetValue(creator))
+            If Monitor.TryEnter(gate) Then Return gate
+        Loop
     End Function
 End Module
