@@ -58,8 +58,10 @@ Friend Class Viewer
 
         System.Windows.Forms.Application.DoEvents()
         Dim interval As String
-        Dim interval2 As Short
+        Dim interval2 As Integer
         interval = Form1.Text1.Text
+        ' Each slide takes its time from the strip's seconds box, so it starts from this one.
+        floater.Text1.Text = interval
         interval2 = CShort(interval) * 1000
         imgPictures.Visible = False
         ' Moves the form to the top left without changing its size, then sizes it to the primary
@@ -273,8 +275,13 @@ Friend Class Viewer
                 floater.indexcnt.Text = indexstr.ToString
                 ' The same index is used for ListBox1 and ListBox2, so ListBox2 must hold an entry
                 ' for every index in ListBox1.
-                img = New Bitmap(Image.FromFile(CStr(Form1.ListBox1.Items.Item(indexstr))))
+                ' The file's own picture and the one on screen before are freed once the copy is up.
+                Using picture As Image = Image.FromFile(CStr(Form1.ListBox1.Items.Item(indexstr)))
+                    img = New Bitmap(picture)
+                End Using
+                Dim shown As Image = imgPictures.Image
                 imgPictures.Image = img
+                If shown IsNot Nothing Then shown.Dispose()
 
                 imgPictures.Left = (Me.Width \ 2) - (imgPictures.Image.Width \ 2)
                 imgPictures.Top = (Me.Height \ 2) - (imgPictures.Image.Height \ 2)

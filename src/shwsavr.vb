@@ -80,7 +80,7 @@ Class shwsavr
             If Me.ListBox1.GetSelected(i) Then
                 ti = ListBox1.Items.Item(i)
                 ListBox2.Items.Add(ti.ToString)
-                ListBox1.Items.Remove(ti)
+                ListBox1.Items.RemoveAt(i)
             End If
         Next i
 
@@ -98,7 +98,7 @@ Class shwsavr
             If Me.ListBox2.GetSelected(i) Then
                 ti = ListBox2.Items.Item(i)
                 ListBox1.Items.Add(ti.ToString)
-                ListBox2.Items.Remove(ti)
+                ListBox2.Items.RemoveAt(i)
             End If
         Next i
 
@@ -172,7 +172,7 @@ Class shwsavr
             ' Reverse order keeps the remaining lower indexes valid after each removal.
             If Me.ListBox1.GetSelected(i) Then
                 ti = ListBox1.Items.Item(i)
-                ListBox1.Items.Remove(ti)
+                ListBox1.Items.RemoveAt(i)
             End If
         Next i
 
@@ -198,7 +198,7 @@ Class shwsavr
         For i = Me.ListBox2.Items.Count - 1 To 0 Step -1
             If Me.ListBox2.GetSelected(i) Then
                 ti = ListBox2.Items.Item(i)
-                ListBox2.Items.Remove(ti)
+                ListBox2.Items.RemoveAt(i)
             End If
         Next i
 

@@ -39,7 +39,9 @@ Public Class SlideshowTests
     Sub StartShowsTheBundledPicturesFullScreenWithTheStrip()
         Ui.Run(Sub()
                    Dim main = Program.StartProgram()
+                   main.Text1.Text = "33"
                    Dim show = StartShow(main)
+                   Assert.Equal(33000, show.Timer1.Interval)
                    Assert.Equal({"1.jpg", "2.jpg", "3.jpg", "4.jpg", "5.jpg"}, main.ListBox2.Items.Cast(Of String)())
                    Assert.Equal(Path.Combine(Program.PicturesFolder, "1.jpg"), main.ListBox1.Items(0))
                    Assert.Equal(Screen.PrimaryScreen.Bounds.Size, show.Size)
@@ -47,6 +49,9 @@ Public Class SlideshowTests
                    Assert.True(Program.Shown(Of floater)().Visible)
                    Assert.Equal("1.jpg", Program.Shown(Of floater)().nameoftfil.Text)
                    Assert.False(main.mnustart.Enabled)
+                   Ui.Raise(show.Timer1, "OnTick", EventArgs.Empty)
+                   Assert.Equal("2.jpg", Program.Shown(Of floater)().nameoftfil.Text)
+                   Assert.Equal(33000, show.Timer1.Interval)
                End Sub)
     End Sub
 
