@@ -275,7 +275,8 @@ Friend Class Viewer
                 floater.indexcnt.Text = indexstr.ToString
                 ' The same index is used for ListBox1 and ListBox2, so ListBox2 must hold an entry
                 ' for every index in ListBox1.
-                ' The file's own picture and the one on screen before are freed once the copy is up.
+                ' The file's own picture is freed once copied, and the one on screen before once the
+                ' copy is up.
                 Using picture As Image = Image.FromFile(CStr(Form1.ListBox1.Items.Item(indexstr)))
                     img = New Bitmap(picture)
                 End Using

@@ -92,7 +92,8 @@ Module Ui
         Do
             Application.DoEvents()
             Dim creator = view.GetType().GetField("thumbCreator", hidden).GetValue(view)
-            Dim gate = If(creator Is Nothing, New Object(), creator.GetType().GetField("lockobject", hidden).GetValue(creator))
+            If creator Is Nothing Then Return Nothing
+            Dim gate = creator.GetType().GetField("lockobject", hidden).GetValue(creator)
             If Monitor.TryEnter(gate) Then Return gate
         Loop
     End Function
