@@ -73,8 +73,7 @@ Friend Class Viewer
         imgPictures.Visible = False
         ' The first picture is item 0. This throws if the list is empty or the file is not an
         ' image.
-        ' A 32-bit copy, as Mono's PictureBox leaves a 24-bit picture blank at its own size.
-        img = New Bitmap(Image.FromFile(usersfles.Items.Item(items).ToString))
+        img = CopyOf(usersfles.Items.Item(items).ToString)
         imgPictures.Image = img
 
         imgPictures.Left = (Me.Width \ 2) - (imgPictures.Image.Width \ 2)
@@ -275,11 +274,8 @@ Friend Class Viewer
                 floater.indexcnt.Text = indexstr.ToString
                 ' The same index is used for ListBox1 and ListBox2, so ListBox2 must hold an entry
                 ' for every index in ListBox1.
-                ' The file's own picture is freed once copied, and the one on screen before once the
-                ' copy is up.
-                Using picture As Image = Image.FromFile(CStr(Form1.ListBox1.Items.Item(indexstr)))
-                    img = New Bitmap(picture)
-                End Using
+                ' The picture on screen before is freed once the copy is up.
+                img = CopyOf(CStr(Form1.ListBox1.Items.Item(indexstr)))
                 Dim shown As Image = imgPictures.Image
                 imgPictures.Image = img
                 If shown IsNot Nothing Then shown.Dispose()
@@ -370,6 +366,16 @@ Friend Class Viewer
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' A 32-bit copy of the picture in a file, as Mono's PictureBox leaves a 24-bit picture blank
+    ''' at its own size. The file's own picture is freed once copied.
+    ''' </summary>
+    Friend Shared Function CopyOf(ByVal path As String) As Image
+        Using picture As Image = Image.FromFile(path)
+            Return New Bitmap(picture)
+        End Using
+    End Function
 
     Private Sub lblTimer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblTimer.Click
 

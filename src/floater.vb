@@ -272,7 +272,7 @@ Friend Class floater
             End If
         Next
         Application.DoEvents()
-        Dim frmImg As Image = New Bitmap(Image.FromFile(Form1.ListBox1.Items(myindex)))
+        Dim frmImg As Image = Viewer.CopyOf(Form1.ListBox1.Items(myindex))
         Dim frmLst As Viewer = New Viewer
         frmLst.Show()
         frmLst.indexcnt.Text = myindex.ToString
@@ -352,7 +352,7 @@ Friend Class floater
                 End If
             Next
             Application.DoEvents()
-            Dim frmImg As Image = New Bitmap(Image.FromFile(Form1.ListBox1.Items(myindex)))
+            Dim frmImg As Image = Viewer.CopyOf(Form1.ListBox1.Items(myindex))
             Dim frmLst As Viewer = New Viewer
             frmLst.Show()
             frmLst.indexcnt.Text = myindex.ToString
