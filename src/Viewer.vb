@@ -336,7 +336,7 @@ Friend Class Viewer
             floater.indexcnt.Text = index.ToString
         End If
     End Sub
-    Private Sub imgpictures_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles imgPictures.MouseClick
+    Private Sub imgPictures_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles imgPictures.MouseClick
         Dim button As Integer = 0
         Dim shift As Short
         Dim X As Single

@@ -52,10 +52,10 @@ Friend Class floater
         End If
     End Sub
     ''' <summary>
-    ''' Runs on any change to the hidden browse box, not on a click. It closes the viewer, passes
-    ''' the text to Form1.browse, then closes the strip.
+    ''' Runs on any change to the hidden browse box. It closes the viewer, passes the text to
+    ''' Form1.browse, then closes the strip.
     ''' </summary>
-    Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles browse.TextChanged
+    Private Sub browse_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles browse.TextChanged
         Viewer.Close()
 
         Dim mytext As String
@@ -69,7 +69,7 @@ Friend Class floater
     ''' Checks clozingCheckBox before the restart. Application.Restart shuts the application down
     ''' and starts a new instance.
     ''' </summary>
-    Private Sub PictureBox6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bwsefldrImage.Click
+    Private Sub bwsefldrImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bwsefldrImage.Click
         clozingCheckBox.CheckState = CheckState.Checked
         Application.Restart()
         Me.Close()
@@ -79,7 +79,7 @@ Friend Class floater
     ''' Only 25 px of the 51 px strip sits above the bottom of the working area. Centring example: a
     ''' width of 1920 with the strip width of 298 gives Left = 960 - 149 = 811.
     ''' </summary>
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub floater_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Top = Screen.PrimaryScreen.WorkingArea.Height - 25
         Me.Left = Screen.PrimaryScreen.WorkingArea.Width \ 2 - Me.Width \ 2
         indexcnt.Text = Viewer.indexcnt.Text
@@ -119,7 +119,7 @@ Friend Class floater
     ''' Stepping down from 2 gives 1, which is raised back to 2. A non-numeric Text1 makes CInt
     ''' throw.
     ''' </summary>
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minusImage.Click
+    Private Sub minusImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minusImage.Click
         Dim mytext As Short
         mytext = CInt(Text1.Text)
         mytext = mytext - 1
@@ -135,7 +135,7 @@ Friend Class floater
     ''' TextBox1 holds the toggle state, and the comparisons are case-sensitive. Check1 is checked
     ''' while paused. When wnvrsn is neither "32" nor "64", the icon is left unchanged.
     ''' </summary>
-    Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles playImage.Click
+    Private Sub playImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles playImage.Click
         If TextBox1.Text = "Play" Then
             TextBox1.Text = "Pause"
             Viewer.Timer1.Stop()
@@ -169,7 +169,7 @@ Friend Class floater
     ''' The value is a Short, so stepping past 32767 throws OverflowException. Form1.Text1 is kept
     ''' equal to Text1.
     ''' </summary>
-    Private Sub PictureBox2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plusImage.Click
+    Private Sub plusImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plusImage.Click
         Dim mytext As Short
         mytext = CInt(Text1.Text)
         mytext = mytext + 1
@@ -183,7 +183,7 @@ Friend Class floater
     ''' An empty or "0" interval becomes 6. The assignment re-enters this handler with "6", which
     ''' passes both checks.
     ''' </summary>
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text1.TextChanged
+    Private Sub Text1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text1.TextChanged
 
         If lodinTimer.Enabled = True Then
             Exit Sub
@@ -198,7 +198,7 @@ Friend Class floater
     ''' <summary>
     ''' Each tick adds one to txtime. The txtime TextChanged handler acts on the new value.
     ''' </summary>
-    Private Sub tmtimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim mytext As String
         mytext = txtime.Text
         Dim myint As New Integer
@@ -213,7 +213,7 @@ Friend Class floater
     ''' Only the values 1 and 2 or more act. Writing "0" re-enters this handler with 0, which does
     ''' nothing, so the count runs 0, 1, 0 when hidden and 0, 1, 2, 0 otherwise.
     ''' </summary>
-    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtime.TextChanged
+    Private Sub txtime_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtime.TextChanged
         If lodinTimer.Enabled = True Then
             Exit Sub
         End If
@@ -233,7 +233,7 @@ Friend Class floater
         End If
     End Sub
 
-    Private Sub PictureBox9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xitImage.Click
+    Private Sub xitImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xitImage.Click
         Application.Restart()
     End Sub
 
@@ -406,7 +406,7 @@ Friend Class floater
         lodeTxt.Text = mytext
     End Sub
 
-    Private Sub TextBox1_TextChanged_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lodeTxt.TextChanged
+    Private Sub lodeTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lodeTxt.TextChanged
         Dim mytext As String
         mytext = lodeTxt.Text
         Dim myint As New Integer
@@ -429,16 +429,16 @@ Friend Class floater
     ''' <summary>
     ''' Minimises only the strip; the slideshow keeps its state.
     ''' </summary>
-    Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Image1.Click
+    Private Sub Image1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Image1.Click
         WindowState = FormWindowState.Minimized
 
     End Sub
 
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nameoftfil.TextChanged
+    Private Sub nameoftfil_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nameoftfil.TextChanged
 
     End Sub
 
-    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles usersfles.SelectedIndexChanged
+    Private Sub usersfles_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles usersfles.SelectedIndexChanged
 
     End Sub
 End Class
