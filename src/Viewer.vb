@@ -18,12 +18,8 @@ Friend Class Viewer
     Dim counter2 As Short
 
     Private Sub Viewer_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-        Dim counter As Short
-        counter = 0
-        ' 27 is the Escape key. Restart starts a new instance, and End stops this one at once.
-        If KeyCode = 27 Then
+        ' Restart starts a new instance, and End stops this one at once.
+        If eventArgs.KeyCode = Keys.Escape Then
             'make SURE the music player window gets CLOSED
             System.Windows.Forms.Application.Restart()
             End
@@ -33,8 +29,6 @@ Friend Class Viewer
     Private Sub Viewer_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         Dim myfiles As String
         Dim items As Integer
-        Dim cntr As Short
-        Dim imgfilename, strpaths As String
         Dim img As Image
         Dim path As String
 
@@ -45,7 +39,6 @@ Friend Class Viewer
         CheckBox1.CheckState = CheckState.Checked
         ' Blocks the UI thread for three seconds before the form is shown.
         System.Threading.Thread.Sleep(3000)
-        Dim filenames As String
         path = browse.Text
         If Form1.browse.Text = "" Then
             path = Form1.ListBox1.Items.Item(0).ToString
@@ -53,7 +46,7 @@ Friend Class Viewer
         items = 0
 
         For Each myfiles In Form1.ListBox1.Items
-            usersfles.Items.Add(myfiles).ToString()
+            usersfles.Items.Add(myfiles)
         Next
 
         System.Windows.Forms.Application.DoEvents()
@@ -177,11 +170,10 @@ Friend Class Viewer
         Dim t As String
         t = txtTime.Text
         Dim i As Integer = CInt(t)
-        Dim identifiers As String
         i = i + 1
         txtTime.Text = i
         If CInt(txtTime.Text) > 1 Then
-            txtTime.Text = "1".ToString
+            txtTime.Text = "1"
         End If
 
     End Sub
@@ -219,39 +211,29 @@ Friend Class Viewer
             s = txtTime.Text
             Dim i As Integer
             i = CInt(s)
-            Dim urlStr As String
-            urlStr = "http://www.vendor.example/LORVAVEX.html"
 
             If i = 1 Then
-                Dim strpaths, itemspath As String
-                Dim cntr As Integer
+                Dim seconds As Integer
                 Dim arrFiles As Array
-                Dim sFile As String
-                Dim indexstr As Integer
-                Dim imgfilename As String
+                Dim index As Integer
                 Dim img As Image
-                Dim interval As String
-                Dim interval2 As Integer
 
                 ' indexcnt holds the index of the picture to show next, not the one on screen.
-                indexstr = indexcnt.Text
-                interval = floater.Text1.Text
-                interval2 = CInt(interval)
-                interval2 = interval2 * 1000
+                index = indexcnt.Text
                 ' Wraps to the first picture at the end of the list, and treats -1 as 0.
-                If indexstr = Form1.ListBox2.Items.Count Then
-                    indexstr = 0
+                If index = Form1.ListBox2.Items.Count Then
+                    index = 0
                 End If
 
                 ' The slide time is re-read from floater on every slide, so a change there applies
                 ' from the next slide. For example, 5 gives 5000 ms.
-                cntr = floater.Text1.Text
-                If (cntr * 1000) <> Timer1.Interval Then
-                    Timer1.Interval = cntr * 1000
+                seconds = floater.Text1.Text
+                If (seconds * 1000) <> Timer1.Interval Then
+                    Timer1.Interval = seconds * 1000
                 End If
 
                 If blFilename = True Then
-                    lblFilename.Text = usersfles.Items.Item(indexstr).ToString
+                    lblFilename.Text = usersfles.Items.Item(index).ToString
                     lblFilename.Visible = True
                 Else
                     lblFilename.Visible = False
@@ -263,19 +245,19 @@ Friend Class Viewer
                 If Form1.browse.Text = "" Then
                 Else
                     path = Form1.browse.Text
-                    arrFiles = System.IO.Directory.GetFileSystemEntries(path.ToString())
+                    arrFiles = System.IO.Directory.GetFileSystemEntries(path)
                 End If
-                If indexstr = Form1.ListBox1.Items.Count Then
-                    indexstr = 0
+                If index = Form1.ListBox1.Items.Count Then
+                    index = 0
                 End If
-                If indexstr = -1 Then
-                    indexstr = 0
+                If index = -1 Then
+                    index = 0
                 End If
-                floater.indexcnt.Text = indexstr.ToString
+                floater.indexcnt.Text = index.ToString
                 ' The same index is used for ListBox1 and ListBox2, so ListBox2 must hold an entry
                 ' for every index in ListBox1.
                 ' The picture on screen before is freed once the copy is up.
-                img = CopyOf(CStr(Form1.ListBox1.Items.Item(indexstr)))
+                img = CopyOf(CStr(Form1.ListBox1.Items.Item(index)))
                 Dim shown As Image = imgPictures.Image
                 imgPictures.Image = img
                 If shown IsNot Nothing Then shown.Dispose()
@@ -304,22 +286,22 @@ Friend Class Viewer
                 imgPictures.Visible = True
 
 
-                floater.nameoftfil.Text = Form1.ListBox2.Items.Item(indexstr).ToString
-                If indexstr = Form1.ListBox2.Items.Count Then
-                    indexstr = 0
+                floater.nameoftfil.Text = Form1.ListBox2.Items.Item(index).ToString
+                If index = Form1.ListBox2.Items.Count Then
+                    index = 0
                 End If
 
                 ' Stores the following index, wrapped to 0 at the end of usersfles.
-                indexstr = indexstr + 1
-                indexcnt.Text = indexstr.ToString
-                If indexstr = usersfles.Items.Count Then
-                    indexstr = 0
-                    indexcnt.Text = "0".ToString
+                index = index + 1
+                indexcnt.Text = index.ToString
+                If index = usersfles.Items.Count Then
+                    index = 0
+                    indexcnt.Text = "0"
                 End If
 
             End If
             If i = 1 Then
-                txtTime.Text = "0".ToString
+                txtTime.Text = "0"
             End If
 
 
@@ -337,11 +319,6 @@ Friend Class Viewer
         End If
     End Sub
     Private Sub imgPictures_MouseClick(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles imgPictures.MouseClick
-        Dim button As Integer = 0
-        Dim shift As Short
-        Dim X As Single
-        Dim Y As Single
-
         ' A right click only restores floater and never minimizes it.
         If eventArgs.Button = Windows.Forms.MouseButtons.Right Then
             If floater.WindowState = FormWindowState.Minimized Then 'maximize
@@ -357,9 +334,9 @@ Friend Class Viewer
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
 
-        If floater.TextBox1.Text = "Play".ToString And Timer1.Enabled = False Then
+        If floater.TextBox1.Text = "Play" And Timer1.Enabled = False Then
 
-            txtTime.Text = "1".ToString
+            txtTime.Text = "1"
             Timer1.Enabled = True
             Timer1.Start()
 
