@@ -58,9 +58,7 @@ Friend Class floater
     Private Sub browse_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles browse.TextChanged
         Viewer.Close()
 
-        Dim mytext As String
-        mytext = browse.Text
-        Form1.browse.Text = mytext
+        Form1.browse.Text = browse.Text
         Application.DoEvents()
         Me.Close()
     End Sub
@@ -83,10 +81,10 @@ Friend Class floater
         Me.Top = Screen.PrimaryScreen.WorkingArea.Height - 25
         Me.Left = Screen.PrimaryScreen.WorkingArea.Width \ 2 - Me.Width \ 2
         indexcnt.Text = Viewer.indexcnt.Text
-        Dim list As String
+        Dim file As String
         usersfles.Items.Clear()
-        For Each list In Form1.ListBox1.Items
-            usersfles.Items.Add(list)
+        For Each file In Form1.ListBox1.Items
+            usersfles.Items.Add(file)
         Next
         ' ListBox2 must hold at least one item here, otherwise Items(0) throws.
         nameoftfil.Text = Form1.ListBox2.Items.Item(0).ToString
@@ -120,14 +118,12 @@ Friend Class floater
     ''' throw.
     ''' </summary>
     Private Sub minusImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minusImage.Click
-        Dim mytext As Short
-        mytext = CInt(Text1.Text)
-        mytext = mytext - 1
-        If mytext = 1 Then mytext = 2
-        Dim textv3 As String
-        textv3 = mytext
-        Text1.Text = textv3
-        Form1.Text1.Text = mytext.ToString
+        Dim seconds As Short
+        seconds = CInt(Text1.Text)
+        seconds = seconds - 1
+        If seconds = 1 Then seconds = 2
+        Text1.Text = seconds
+        Form1.Text1.Text = seconds.ToString
         Application.DoEvents()
     End Sub
 
@@ -140,10 +136,10 @@ Friend Class floater
             TextBox1.Text = "Pause"
             Viewer.Timer1.Stop()
             Timer1.Enabled = False
-            If Form1.wnvrsn.Text = "32".ToString Then
+            If Form1.wnvrsn.Text = "32" Then
                 playImage.Image = Image.FromFile("C:\Program Files\LORVAVEX One\pause40.jpg")
             End If
-            If Form1.wnvrsn.Text = "64".ToString Then
+            If Form1.wnvrsn.Text = "64" Then
                 playImage.Image = Image.FromFile("C:\Program Files (x86)\LORVAVEX One\pause40.jpg")
             End If
 
@@ -153,13 +149,13 @@ Friend Class floater
             TextBox1.Text = "Play"
             Viewer.Timer1.Enabled = True
             Viewer.Timer1.Start()
-            txtime.Text = "0".ToString
+            txtime.Text = "0"
             Check1.CheckState = CheckState.Unchecked
             Timer1.Enabled = True
-            If Form1.wnvrsn.Text = "32".ToString Then
+            If Form1.wnvrsn.Text = "32" Then
                 playImage.Image = Image.FromFile("C:\Program Files\LORVAVEX One\play40.jpg")
             End If
-            If Form1.wnvrsn.Text = "64".ToString Then
+            If Form1.wnvrsn.Text = "64" Then
                 playImage.Image = Image.FromFile("C:\Program Files (x86)\LORVAVEX One\play40.jpg")
             End If
             Viewer.WindowState = FormWindowState.Minimized
@@ -170,13 +166,11 @@ Friend Class floater
     ''' equal to Text1.
     ''' </summary>
     Private Sub plusImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles plusImage.Click
-        Dim mytext As Short
-        mytext = CInt(Text1.Text)
-        mytext = mytext + 1
-        Dim textv3 As String
-        textv3 = mytext
-        Text1.Text = textv3
-        Form1.Text1.Text = mytext.ToString
+        Dim seconds As Short
+        seconds = CInt(Text1.Text)
+        seconds = seconds + 1
+        Text1.Text = seconds
+        Form1.Text1.Text = seconds.ToString
     End Sub
 
     ''' <summary>
@@ -188,11 +182,11 @@ Friend Class floater
         If lodinTimer.Enabled = True Then
             Exit Sub
         End If
-        If Text1.Text = "0".ToString Then
-            Text1.Text = "6".ToString
+        If Text1.Text = "0" Then
+            Text1.Text = "6"
         End If
         If Text1.Text = "" Then
-            Text1.Text = "6".ToString
+            Text1.Text = "6"
         End If
     End Sub
     ''' <summary>
@@ -201,7 +195,7 @@ Friend Class floater
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim mytext As String
         mytext = txtime.Text
-        Dim myint As New Integer
+        Dim myint As Integer
         myint = CInt(mytext)
         myint = myint + 1
         mytext = myint
@@ -219,7 +213,7 @@ Friend Class floater
         End If
         Dim mytext As String
         mytext = txtime.Text
-        Dim myint As New Integer
+        Dim myint As Integer
         myint = CInt(mytext)
         If myint = 1 And hiddnCheckBox.CheckState = CheckState.Checked Then
             Me.Visible = False
@@ -229,7 +223,7 @@ Friend Class floater
         End If
         If myint = 1 And hiddnCheckBox.CheckState = CheckState.Unchecked Then Me.Visible = True
         If myint >= 2 Then
-            txtime.Text = "0".ToString
+            txtime.Text = "0"
         End If
     End Sub
 
@@ -250,10 +244,10 @@ Friend Class floater
         nameoftfil.Text = Form1.ListBox2.Items(myindex).ToString
 
         Timer1.Enabled = False
-        If Form1.wnvrsn.Text = "32".ToString Then
+        If Form1.wnvrsn.Text = "32" Then
             playImage.Image = Image.FromFile("C:\Program Files\LORVAVEX One\pause40.jpg")
         End If
-        If Form1.wnvrsn.Text = "64".ToString Then
+        If Form1.wnvrsn.Text = "64" Then
             playImage.Image = Image.FromFile("C:\Program Files (x86)\LORVAVEX One\pause40.jpg")
         End If
 
@@ -266,56 +260,56 @@ Friend Class floater
         ' The old viewer is closed first. DoEvents then lets the close finish before a new Viewer
         ' is shown.
         For Each frm As Form In Application.OpenForms
-            If frm.Name.ToString = "Viewer".ToString Then
+            If frm.Name = "Viewer" Then
                 frm.Close()
                 Exit For
             End If
         Next
         Application.DoEvents()
-        Dim frmImg As Image = Viewer.CopyOf(Form1.ListBox1.Items(myindex))
-        Dim frmLst As Viewer = New Viewer
-        frmLst.Show()
-        frmLst.indexcnt.Text = myindex.ToString
-        frmLst.imgPictures.Image = frmImg
-        frmLst.imgPictures.Left = Me.Width \ 2 - frmLst.imgPictures.Image.Width \ 2
-        frmLst.imgPictures.Top = Me.Height \ 2 - frmLst.imgPictures.Image.Height \ 2
-        frmLst.imgPictures.Width = frmLst.imgPictures.Image.Width
-        frmLst.imgPictures.Height = frmLst.imgPictures.Image.Height
+        Dim picture As Image = Viewer.CopyOf(Form1.ListBox1.Items(myindex))
+        Dim newViewer As Viewer = New Viewer
+        newViewer.Show()
+        newViewer.indexcnt.Text = myindex.ToString
+        newViewer.imgPictures.Image = picture
+        newViewer.imgPictures.Left = Me.Width \ 2 - newViewer.imgPictures.Image.Width \ 2
+        newViewer.imgPictures.Top = Me.Height \ 2 - newViewer.imgPictures.Image.Height \ 2
+        newViewer.imgPictures.Width = newViewer.imgPictures.Image.Width
+        newViewer.imgPictures.Height = newViewer.imgPictures.Image.Height
 
         ' Too wide: the height is scaled by the same ratio, then the width is clamped. Example:
         ' 3840x2160 on a 1920x1080 screen gives 1920/3840*2160 = 1080 high and 1920 wide.
-        If frmLst.imgPictures.Width > Screen.PrimaryScreen.Bounds.Width Then
-            frmLst.imgPictures.SizeMode = PictureBoxSizeMode.StretchImage
-            frmLst.imgPictures.Height = Screen.PrimaryScreen.Bounds.Width / frmLst.imgPictures.Width * frmLst.imgPictures.Height
-            frmLst.imgPictures.Width = Screen.PrimaryScreen.Bounds.Width
+        If newViewer.imgPictures.Width > Screen.PrimaryScreen.Bounds.Width Then
+            newViewer.imgPictures.SizeMode = PictureBoxSizeMode.StretchImage
+            newViewer.imgPictures.Height = Screen.PrimaryScreen.Bounds.Width / newViewer.imgPictures.Width * newViewer.imgPictures.Height
+            newViewer.imgPictures.Width = Screen.PrimaryScreen.Bounds.Width
         End If
         ' Too tall: the width is scaled and the height is clamped. Example: 1000x2160 on a 1080
         ' screen gives 1080/2160*1000 = 500 wide.
-        If frmLst.imgPictures.Height > Screen.PrimaryScreen.Bounds.Height Then
-            frmLst.imgPictures.SizeMode = PictureBoxSizeMode.StretchImage
-            frmLst.imgPictures.Width = Screen.PrimaryScreen.Bounds.Height / frmLst.imgPictures.Height * frmLst.imgPictures.Width
-            frmLst.imgPictures.Height = Screen.PrimaryScreen.Bounds.Height
+        If newViewer.imgPictures.Height > Screen.PrimaryScreen.Bounds.Height Then
+            newViewer.imgPictures.SizeMode = PictureBoxSizeMode.StretchImage
+            newViewer.imgPictures.Width = Screen.PrimaryScreen.Bounds.Height / newViewer.imgPictures.Height * newViewer.imgPictures.Width
+            newViewer.imgPictures.Height = Screen.PrimaryScreen.Bounds.Height
         End If
         ' The picture is centred on the primary screen. Example: 1600 wide on 1920 gives Left =
         ' 160. "/" yields a Double, which is rounded when stored in the Integer property.
-        frmLst.imgPictures.Left = (Screen.PrimaryScreen.Bounds.Width - frmLst.imgPictures.Width) / 2
-        frmLst.imgPictures.Top = (Screen.PrimaryScreen.Bounds.Height - frmLst.imgPictures.Height) / 2
-        frmLst.imgPictures.Visible = True
+        newViewer.imgPictures.Left = (Screen.PrimaryScreen.Bounds.Width - newViewer.imgPictures.Width) / 2
+        newViewer.imgPictures.Top = (Screen.PrimaryScreen.Bounds.Height - newViewer.imgPictures.Height) / 2
+        newViewer.imgPictures.Visible = True
         fwdButton.Enabled = True
-        TextBox1.Text = "Pause".ToString
+        TextBox1.Text = "Pause"
         ' The new viewer starts with its timer off, to match the "Pause" state set just above.
-        frmLst.Timer1.Enabled = False
+        newViewer.Timer1.Enabled = False
         If Me.WindowState = FormWindowState.Minimized Then
             Me.WindowState = FormWindowState.Maximized
         End If
         ' If two Viewer forms are open, the second in OpenForms order is closed. The sub then
         ' returns before the strip is set back to Normal.
-        Dim myH2Count As Integer = 0
+        Dim viewerCount As Integer = 0
         For Each frm As Form In Application.OpenForms
-            If frm.Name.ToString = "Viewer".ToString Then
-                myH2Count = myH2Count + 1
+            If frm.Name = "Viewer" Then
+                viewerCount = viewerCount + 1
             End If
-            If myH2Count = 2 Then
+            If viewerCount = 2 Then
                 frm.Close()
                 Exit Sub
             End If
@@ -335,10 +329,10 @@ Friend Class floater
             nameoftfil.Text = Form1.ListBox2.Items(myindex).ToString
 
             Timer1.Enabled = False
-            If Form1.wnvrsn.Text = "32".ToString Then
+            If Form1.wnvrsn.Text = "32" Then
                 playImage.Image = Image.FromFile("C:\Program Files\LORVAVEX One\pause40.jpg")
             End If
-            If Form1.wnvrsn.Text = "64".ToString Then
+            If Form1.wnvrsn.Text = "64" Then
                 playImage.Image = Image.FromFile("C:\Program Files (x86)\LORVAVEX One\pause40.jpg")
             End If
 
@@ -346,43 +340,43 @@ Friend Class floater
             Application.DoEvents()
             Form1.WindowState = FormWindowState.Minimized
             For Each frm As Form In Application.OpenForms
-                If frm.Name.ToString = "Viewer".ToString Then
+                If frm.Name = "Viewer" Then
                     frm.Close()
                     Exit For
                 End If
             Next
             Application.DoEvents()
-            Dim frmImg As Image = Viewer.CopyOf(Form1.ListBox1.Items(myindex))
-            Dim frmLst As Viewer = New Viewer
-            frmLst.Show()
-            frmLst.indexcnt.Text = myindex.ToString
-            frmLst.imgPictures.Image = frmImg
-            frmLst.imgPictures.Left = Me.Width \ 2 - frmLst.imgPictures.Image.Width \ 2
-            frmLst.imgPictures.Top = Me.Height \ 2 - frmLst.imgPictures.Image.Height \ 2
-            frmLst.imgPictures.Width = frmLst.imgPictures.Image.Width
-            frmLst.imgPictures.Height = frmLst.imgPictures.Image.Height
-            If frmLst.imgPictures.Width > Screen.PrimaryScreen.Bounds.Width Then
-                frmLst.imgPictures.SizeMode = PictureBoxSizeMode.StretchImage
-                frmLst.imgPictures.Height = Screen.PrimaryScreen.Bounds.Width / frmLst.imgPictures.Width * frmLst.imgPictures.Height
-                frmLst.imgPictures.Width = Screen.PrimaryScreen.Bounds.Width
+            Dim picture As Image = Viewer.CopyOf(Form1.ListBox1.Items(myindex))
+            Dim newViewer As Viewer = New Viewer
+            newViewer.Show()
+            newViewer.indexcnt.Text = myindex.ToString
+            newViewer.imgPictures.Image = picture
+            newViewer.imgPictures.Left = Me.Width \ 2 - newViewer.imgPictures.Image.Width \ 2
+            newViewer.imgPictures.Top = Me.Height \ 2 - newViewer.imgPictures.Image.Height \ 2
+            newViewer.imgPictures.Width = newViewer.imgPictures.Image.Width
+            newViewer.imgPictures.Height = newViewer.imgPictures.Image.Height
+            If newViewer.imgPictures.Width > Screen.PrimaryScreen.Bounds.Width Then
+                newViewer.imgPictures.SizeMode = PictureBoxSizeMode.StretchImage
+                newViewer.imgPictures.Height = Screen.PrimaryScreen.Bounds.Width / newViewer.imgPictures.Width * newViewer.imgPictures.Height
+                newViewer.imgPictures.Width = Screen.PrimaryScreen.Bounds.Width
             End If
-            If frmLst.imgPictures.Height > Screen.PrimaryScreen.Bounds.Height Then
-                frmLst.imgPictures.SizeMode = PictureBoxSizeMode.StretchImage
-                frmLst.imgPictures.Width = Screen.PrimaryScreen.Bounds.Height / frmLst.imgPictures.Height * frmLst.imgPictures.Width
-                frmLst.imgPictures.Height = Screen.PrimaryScreen.Bounds.Height
+            If newViewer.imgPictures.Height > Screen.PrimaryScreen.Bounds.Height Then
+                newViewer.imgPictures.SizeMode = PictureBoxSizeMode.StretchImage
+                newViewer.imgPictures.Width = Screen.PrimaryScreen.Bounds.Height / newViewer.imgPictures.Height * newViewer.imgPictures.Width
+                newViewer.imgPictures.Height = Screen.PrimaryScreen.Bounds.Height
             End If
-            frmLst.imgPictures.Left = (Screen.PrimaryScreen.Bounds.Width - frmLst.imgPictures.Width) / 2
-            frmLst.imgPictures.Top = (Screen.PrimaryScreen.Bounds.Height - frmLst.imgPictures.Height) / 2
-            frmLst.imgPictures.Visible = True
+            newViewer.imgPictures.Left = (Screen.PrimaryScreen.Bounds.Width - newViewer.imgPictures.Width) / 2
+            newViewer.imgPictures.Top = (Screen.PrimaryScreen.Bounds.Height - newViewer.imgPictures.Height) / 2
+            newViewer.imgPictures.Visible = True
             fwdButton.Enabled = True
-            TextBox1.Text = "Pause".ToString
-            frmLst.Timer1.Enabled = False
-            Dim myH2Count As Integer = 0
+            TextBox1.Text = "Pause"
+            newViewer.Timer1.Enabled = False
+            Dim viewerCount As Integer = 0
             For Each frm As Form In Application.OpenForms
-                If frm.Name.ToString = "Viewer".ToString Then
-                    myH2Count = myH2Count + 1
+                If frm.Name = "Viewer" Then
+                    viewerCount = viewerCount + 1
                 End If
-                If myH2Count = 2 Then
+                If viewerCount = 2 Then
                     frm.Close()
                     Exit For
                 End If
@@ -399,7 +393,7 @@ Friend Class floater
     Private Sub lodinTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lodinTimer.Tick
         Dim mytext As String
         mytext = lodeTxt.Text
-        Dim myint As New Integer
+        Dim myint As Integer
         myint = CInt(mytext)
         myint = myint + 1
         mytext = myint
@@ -409,14 +403,14 @@ Friend Class floater
     Private Sub lodeTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lodeTxt.TextChanged
         Dim mytext As String
         mytext = lodeTxt.Text
-        Dim myint As New Integer
+        Dim myint As Integer
         myint = CInt(mytext)
         ' At 3 ticks the load window ends. Until then the Text1, txtime and indexcnt handlers
         ' return at once. Resetting to "0" re-enters this handler with 0, which does nothing.
         If myint = 3 Then
             lodinTimer.Enabled = False
             lodinTimer.Stop()
-            lodeTxt.Text = "0".ToString
+            lodeTxt.Text = "0"
         End If
     End Sub
 
