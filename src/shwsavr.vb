@@ -5,7 +5,7 @@ Class shwsavr
     Private Sub BrowseMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseMenuItem.Click
         ' Declare new instance of OpenFileDialog object.
 
-        Dim bx As String
+        Dim fileName As String
         Dim dlg As OpenFileDialog = New OpenFileDialog
 
         ' Using OpenFileDialog object. 
@@ -18,28 +18,27 @@ Class shwsavr
             Case System.Windows.Forms.DialogResult.Cancel
                 Exit Sub
             Case System.Windows.Forms.DialogResult.OK
-                For Each bx In dlg.FileNames
-                    ListBox1.Items.Add(bx)
+                For Each fileName In dlg.FileNames
+                    ListBox1.Items.Add(fileName)
                 Next
         End Select
 
     End Sub
     Private Sub ClearListToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearListToolStripMenuItem.Click
 
-        Dim myst As Object
-        Dim rsp As Object
-        Dim sst As Object
-        Dim yptyp As Object
+        Dim Msg, Title As String
+        Dim Response As MsgBoxResult
+        Dim Style As MsgBoxStyle
 
-        myst = "Are you sure you want to erase files from Selections List?"
-        yptyp = "Erase files from list?"
-        sst = MsgBoxStyle.YesNo
-        rsp = MsgBox(myst, sst, yptyp)
-        Select Case rsp
+        Msg = "Are you sure you want to erase files from Selections List?"
+        Title = "Erase files from list?"
+        Style = MsgBoxStyle.YesNo
+        Response = MsgBox(Msg, Style, Title)
+        Select Case Response
             Case MsgBoxResult.Yes
                 ListBox1.Items.Clear()
         End Select
-        Select Case rsp
+        Select Case Response
             Case MsgBoxResult.No
                 MsgBox("No action taken.")
         End Select
@@ -48,20 +47,19 @@ Class shwsavr
 
     Private Sub CleerList2MenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CleerList2MenuItem.Click
 
-        Dim myst As Object
-        Dim rsp As Object
-        Dim sst As Object
-        Dim yptyp As Object
+        Dim Msg, Title As String
+        Dim Response As MsgBoxResult
+        Dim Style As MsgBoxStyle
 
-        myst = "Are you sure you want to erase files from Save Files list?"
-        yptyp = "Erase files from list?"
-        sst = MsgBoxStyle.YesNo
-        rsp = MsgBox(myst, sst, yptyp)
-        Select Case rsp
+        Msg = "Are you sure you want to erase files from Save Files list?"
+        Title = "Erase files from list?"
+        Style = MsgBoxStyle.YesNo
+        Response = MsgBox(Msg, Style, Title)
+        Select Case Response
             Case MsgBoxResult.Yes
                 ListBox2.Items.Clear()
         End Select
-        Select Case rsp
+        Select Case Response
             Case MsgBoxResult.No
                 MsgBox("No action taken.")
         End Select
@@ -105,8 +103,6 @@ Class shwsavr
     End Sub
     Private Sub SaveListAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveListAsToolStripMenuItem.Click
 
-        Dim myFileDialog As New SaveFileDialog()
-
         SaveFileDialog1.Title = "Save Custom List"
         SaveFileDialog1.Filter = "List Files |*.lst"
         SaveFileDialog1.RestoreDirectory = True
@@ -147,31 +143,29 @@ Class shwsavr
     End Sub
 
     Private Sub shwsavr_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim myfc As String
-        Dim sf As String
-        myfc = "C:\Program Files\LORVAVEX One"
-        sf = "C:\Program Files\LORVAVEX One\Custom Lists"
+        Dim programFolder As String
+        Dim listsFolder As String
+        programFolder = "C:\Program Files\LORVAVEX One"
+        listsFolder = "C:\Program Files\LORVAVEX One\Custom Lists"
         ' Check whether directory doesn't exists and then create
-        If Not System.IO.Directory.Exists(myfc) Then
+        If Not System.IO.Directory.Exists(programFolder) Then
             ' The parent folder is created first so the Custom Lists folder below it can be made.
             ' Saving and loading both rely on that folder existing.
-            System.IO.Directory.CreateDirectory(myfc)
+            System.IO.Directory.CreateDirectory(programFolder)
         End If
         ' Check whether directory doesn't exists and then create
-        If Not System.IO.Directory.Exists(sf) Then
-            System.IO.Directory.CreateDirectory(sf)
+        If Not System.IO.Directory.Exists(listsFolder) Then
+            System.IO.Directory.CreateDirectory(listsFolder)
         End If
 
     End Sub
     Private Sub DeleteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteToolStripMenuItem.Click
-        Dim ti As Object
         Dim i As Integer
 
         'Delete any Selected Files from listbox
         For i = Me.ListBox1.Items.Count - 1 To 0 Step -1
             ' Reverse order keeps the remaining lower indexes valid after each removal.
             If Me.ListBox1.GetSelected(i) Then
-                ti = ListBox1.Items.Item(i)
                 ListBox1.Items.RemoveAt(i)
             End If
         Next i
@@ -192,12 +186,10 @@ Class shwsavr
         Next i
     End Sub
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
-        Dim ti As Object
         Dim i As Integer
         'Delete any Selected Files from listbox
         For i = Me.ListBox2.Items.Count - 1 To 0 Step -1
             If Me.ListBox2.GetSelected(i) Then
-                ti = ListBox2.Items.Item(i)
                 ListBox2.Items.RemoveAt(i)
             End If
         Next i
@@ -215,21 +207,21 @@ Class shwsavr
     Private Sub lodeMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lodeMenuItem.Click
 
         'Here we are loading 'Load Saved List' from the custom list button.
-        Dim myfc As String = "C:\Program Files\LORVAVEX One\Custom Lists"
+        Dim listsFolder As String = "C:\Program Files\LORVAVEX One\Custom Lists"
 
-        If Not System.IO.Directory.Exists(myfc) Then
-            System.IO.Directory.CreateDirectory(myfc)
+        If Not System.IO.Directory.Exists(listsFolder) Then
+            System.IO.Directory.CreateDirectory(listsFolder)
         End If
 
         Dim selectedFile As String
         Dim dlgResult As DialogResult
-        Dim newFile As New OpenFileDialog
+        Dim dlg As New OpenFileDialog
         Dim reader As StreamReader
 
-        newFile.Multiselect = False
-        newFile.ShowReadOnly = True
-        newFile.Filter = "List Files |*.lst"
-        dlgResult = newFile.ShowDialog()
+        dlg.Multiselect = False
+        dlg.ShowReadOnly = True
+        dlg.Filter = "List Files |*.lst"
+        dlgResult = dlg.ShowDialog()
 
         Select Case dlgResult
 
@@ -242,15 +234,14 @@ Class shwsavr
 
                 ' Only the picked file's name is used, so a list chosen from any other folder is
                 ' looked up in the fixed Custom Lists folder.
-                selectedFile = Path.Combine("C:\Program Files\LORVAVEX One\Custom Lists", newFile.SafeFileName)
+                selectedFile = Path.Combine("C:\Program Files\LORVAVEX One\Custom Lists", dlg.SafeFileName)
                 If Not File.Exists(selectedFile) Then
                     MsgBox("Can't find " & selectedFile.ToString & vbCr & "Please try again.")
                     Exit Sub
                 End If
 
-                reader = New StreamReader(Path.Combine("C:\Program Files\LORVAVEX One\Custom Lists", newFile.SafeFileName))
+                reader = New StreamReader(Path.Combine("C:\Program Files\LORVAVEX One\Custom Lists", dlg.SafeFileName))
 
-Load_File:
                 ' Case Else lets any non-Cancel result reach here, but lines are read only on OK.
                 If dlgResult = System.Windows.Forms.DialogResult.OK Then
                     While Not reader.EndOfStream
@@ -275,7 +266,6 @@ Load_File:
         Dim L As Integer
         Dim Sx As Integer
         Dim msname As String
-        Dim ndx As Integer
 
         ' An empty save list stops here, so the main window's lists are never cleared without a
         ' replacement.
@@ -293,8 +283,7 @@ Load_File:
         For Each Itm As Object In Me.ListBox2.Items
             ' Each item is converted implicitly to a String, so items must be path strings.
             pt = Itm
-            ndx = Form1.ListBox1.Items.Add(pt)
-            ndx.ToString()
+            Form1.ListBox1.Items.Add(pt)
         Next
 
         For Each Itm As Object In Me.ListBox2.Items
