@@ -22,25 +22,21 @@ Friend Class Form1
 
     Public Sub Playmusic()
         Dim select_music As String
-        Dim find_music, source As String
         select_music = music.Text
         If musicCheck.CheckState = CheckState.Checked Then
             Process.Start(select_music, 4)
         End If
-        If musicCheck.CheckState = CheckState.Unchecked Then
-        End If
         If browse.Text = "" Then
 
-            If wnvrsn.Text = 32.ToString Then
+            If wnvrsn.Text = "32" Then
                 browse.Text = "C:\Program Files\LORVAVEX One\Pictures"
             End If
-            If wnvrsn.Text = 64.ToString Then
+            If wnvrsn.Text = "64" Then
                 browse.Text = "C:\Program Files (x86)\LORVAVEX One\Pictures"
             End If
             loadlist()
         End If
         mnustart.Enabled = False
-        source = browse.Text
     End Sub
     '##################################################################################
     'NAG COUNT THIS IS ALL YOU NEED TO PUT FOR NAG ROUTINE
@@ -127,13 +123,13 @@ Friend Class Form1
         Process.Start("https://www.amazon.com/b?_encoding=UTF8&tag=YOUR_AFFILIATE_TAG&linkCode=ur2&linkId=YOUR_LINK_ID&camp=1789&creative=9325&node=172282")
         WebDateBrowser.Navigate("http://www.vendor.example/dateonly.html")
         wndwtest()
-        stprrmissions()
+        setpermissions()
         Dim PicDest As String = "C:\LORVAVEX One\Favorite Photos\"
-        If wnvrsn.Text.ToString = 64.ToString Then
+        If wnvrsn.Text = "64" Then
             PicDest = "C:\Program Files\LORVAVEX One (x86)\Favorite Photos\"
         End If
         Dim CustDest As String = ("C:\Program Files\LORVAVEX One\Custom Lists")
-        If wnvrsn.Text.ToString = 64.ToString Then
+        If wnvrsn.Text = "64" Then
             CustDest = ("C:\Program Files (x86)\LORVAVEX One\Custom Lists")
         End If
         If Not IO.Directory.Exists(CustDest) Then
@@ -159,16 +155,16 @@ Friend Class Form1
 
     End Sub
 
-    Sub stprrmissions()
+    Sub setpermissions()
         On Error Resume Next ' Windows ACLs are not supported on every platform.
-        Dim Nasadster As String = "C:\Program Files\LORVAVEX One"
-        If wnvrsn.Text.ToString = 64.ToString Then
-            Nasadster = ("C:\Program Files (x86)\LORVAVEX One")
+        Dim programFolder As String = "C:\Program Files\LORVAVEX One"
+        If wnvrsn.Text = "64" Then
+            programFolder = ("C:\Program Files (x86)\LORVAVEX One")
         End If
-        Dim di As New IO.DirectoryInfo(Nasadster.ToString)
+        Dim di As New IO.DirectoryInfo(programFolder)
 
 
-        Dim acl As System.Security.AccessControl.DirectorySecurity = New System.Security.AccessControl.DirectorySecurity(Nasadster, System.Security.AccessControl.AccessControlSections.All)
+        Dim acl As System.Security.AccessControl.DirectorySecurity = New System.Security.AccessControl.DirectorySecurity(programFolder, System.Security.AccessControl.AccessControlSections.All)
         acl.AddAccessRule(New System.Security.AccessControl.FileSystemAccessRule("Users", System.Security.AccessControl.FileSystemRights.FullControl, System.Security.AccessControl.InheritanceFlags.ContainerInherit Or System.Security.AccessControl.InheritanceFlags.ObjectInherit, System.Security.AccessControl.PropagationFlags.None, System.Security.AccessControl.AccessControlType.Allow))
         di.SetAccessControl(acl)
     End Sub
@@ -338,9 +334,9 @@ errFailure:
         End If
         Dim collection As FormCollection
         collection = Application.OpenForms()
-        Dim frrm As Form
-        For Each frrm In collection
-            If frrm.Name.ToString = "Viewer".ToString Then
+        Dim frm As Form
+        For Each frm In collection
+            If frm.Name = "Viewer" Then
 
                 MsgBox("LORVAVEX One Slideshow is still running.", MsgBoxStyle.Information)
 
@@ -373,16 +369,16 @@ errFailure:
             validfiles = "bmp cut dcx dds ico gif jpg lbm lif mdl pcd pcx pic png pnm psd psp raw sgi tga tif wal act pal hdr BMP CUT DCX DDS ICO GIF JPEG LBM LIF MDL PCD PCX PIC PNG PNM PSD PSP RAW SGI TGA TIF WAL ACT PAL iff IFF peg PEG"
             For Each fil In someNames
                 If validfiles.Contains(Microsoft.VisualBasic.Right(fil, 3).ToString) Then
-                    ListBox1.Items.Add(fil).ToString()
-                    Dim CallBack As Integer
-                    Dim alenbak As Integer
+                    ListBox1.Items.Add(fil)
+                    Dim pathLength As Integer
+                    Dim lastSeparator As Integer
 
-                    Dim amtoust As Integer
-                    CallBack = Len(fil.ToString)
+                    Dim nameLength As Integer
+                    pathLength = Len(fil.ToString)
 
-                    alenbak = InStrRev(fil, IO.Path.DirectorySeparatorChar)
-                    amtoust = CallBack - alenbak
-                    ListBox2.Items.Add(Microsoft.VisualBasic.Right(fil, amtoust))
+                    lastSeparator = InStrRev(fil, IO.Path.DirectorySeparatorChar)
+                    nameLength = pathLength - lastSeparator
+                    ListBox2.Items.Add(Microsoft.VisualBasic.Right(fil, nameLength))
 
 
                 End If
@@ -404,7 +400,6 @@ errFailure:
             Dim Response As MsgBoxResult
             Dim Style As MsgBoxStyle
             Dim Title As String
-            Dim UnloadMode As System.Windows.Forms.CloseReason = e.CloseReason
             Msg = "Are you sure you want to Exit?"
             Title = "Exit now?"
             Style = MsgBoxStyle.YesNo
@@ -435,9 +430,6 @@ errFailure:
             'End program if user clicks Yes button.
             End      ' Terminate program.
         End If
-        If Response = MsgBoxResult.No Then
-
-        End If
     End Sub
 
     Public Sub mnuOrder_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
@@ -453,19 +445,17 @@ errFailure:
         End If
         If browse.Text = "" Then
 
-            If wnvrsn.Text = 32.ToString Then
+            If wnvrsn.Text = "32" Then
                 browse.Text = "C:\Program Files\LORVAVEX One\Pictures"
 
             End If
-            If wnvrsn.Text = 64.ToString Then
+            If wnvrsn.Text = "64" Then
                 browse.Text = "C:\Program Files (x86)\LORVAVEX One\Pictures"
             End If
             loadlist()
 
         End If
         mnustart.Enabled = False
-        Dim source As String
-        source = browse.Text
         Windows.Forms.Application.DoEvents()
         If musicCheck.CheckState = CheckState.Checked And music.Text <> "" Then
             Playmusic()
@@ -488,13 +478,13 @@ errFailure:
     End Sub
 
     Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
-        Dim tsort As New Zhelp
-        tsort.Show()
+        Dim helpForm As New Zhelp
+        helpForm.Show()
     End Sub
 
     Private Sub KeyEntryMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyEntryMenuItem.Click
-        Dim tsort As New secure
-        tsort.Show()
+        Dim keyEntry As New secure
+        keyEntry.Show()
     End Sub
 
     Private Sub loadinTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles loadinTimer.Tick
@@ -553,7 +543,7 @@ errFailure:
             End If
         End If
 
-        Dim strFileName As String : Dim strFileSize As String
+        Dim strFileName As String
         Dim nFileLen As Integer
         Dim nFilePos As Integer
 
@@ -564,8 +554,7 @@ errFailure:
             nFilePos = InStrRev(strFilePath, IO.Path.DirectorySeparatorChar)
             nFileLen = nFileLen - nFilePos
             strFileName = Microsoft.VisualBasic.Right(strFilePath, nFileLen)
-            Dim sds As Integer = ListBox4.Items.Add(strFileName)
-            sds.ToString()
+            ListBox4.Items.Add(strFileName)
 
         Next
 
@@ -808,16 +797,16 @@ ErrorHandler:
 
         For Each myName In showsaveraray
             If validfiles.Contains(Microsoft.VisualBasic.Right(myName, 3).ToString) Then
-                ListBox1.Items.Add(myName).ToString()
-                Dim CallBack As Integer
-                Dim alenbak As Integer
+                ListBox1.Items.Add(myName)
+                Dim pathLength As Integer
+                Dim lastSeparator As Integer
 
-                Dim amtoust As Integer
-                CallBack = Len(myName.ToString)
+                Dim nameLength As Integer
+                pathLength = Len(myName.ToString)
 
-                alenbak = InStrRev(myName, IO.Path.DirectorySeparatorChar)
-                amtoust = CallBack - alenbak
-                ListBox2.Items.Add(Microsoft.VisualBasic.Right(myName, amtoust))
+                lastSeparator = InStrRev(myName, IO.Path.DirectorySeparatorChar)
+                nameLength = pathLength - lastSeparator
+                ListBox2.Items.Add(Microsoft.VisualBasic.Right(myName, nameLength))
 
             End If
         Next myName
@@ -825,8 +814,8 @@ ErrorHandler:
     End Sub
 
     Private Sub AbowtMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AbowtMenuItem.Click
-        Dim ShowMam As New AboutBox1
-        ShowMam.Show()
+        Dim about As New AboutBox1
+        about.Show()
     End Sub
 
     Private Sub Text1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text1.TextChanged
