@@ -4,7 +4,6 @@ Public Class Player1
     Private Sub Player1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.WindowState = FormWindowState.Minimized
         Dim files As String
-        Dim ImageTotal As Integer
         Dim t1 As IWMPPlaylist = media1.playlistCollection.newPlaylist("LORVAVEX One")
         If Form1.paidbox.CheckState = CheckState.Unchecked Then
             t1 = media1.playlistCollection.newPlaylist("Register to remove this nag.")
@@ -12,10 +11,8 @@ Public Class Player1
         If Form1.paidbox.CheckState = CheckState.Checked Then
             t1 = media1.playlistCollection.newPlaylist("LORVAVEX One")
         End If
-        Dim musc As IWMPMedia3
         For Each files In Form1.ListBox3.Items
             ListBox1.Items.Add(files)
-            musc = media1.newMedia(files)
             t1.appendItem(media1.newMedia(files))
             media1.URL = files
         Next
@@ -25,8 +22,6 @@ Public Class Player1
 
         ' This replaces the single URL left by the loop with the whole playlist.
         media1.currentPlaylist = t1
-        ImageTotal = ListBox1.Items.Count
-        ImageTotal = ImageTotal - 1
         ' ListBox4 must hold at least one title, or index 0 is out of range.
         ListBox2.SelectedIndex = 0
         media1.Ctlcontrols.play()
@@ -42,19 +37,19 @@ Public Class Player1
         Else
             ' Track names must be whole numbers counted from 1, in ListBox2 order; a track named
             ' "3" selects row 2.
-            Dim sok As Integer = CInt(media1.currentMedia.name)
-            sok = sok - 1
-            ListBox2.SelectedIndex = sok
+            Dim row As Integer = CInt(media1.currentMedia.name)
+            row = row - 1
+            ListBox2.SelectedIndex = row
         End If
     End Sub
 
     Private Sub loadinTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles loadinTimer.Tick
         Dim g1 As String = lodeTxt.Text
         Dim g As Integer = CInt(g1)
-        Dim track As Integer = g + 1
+        Dim ticks As Integer = g + 1
 
 
-        lodeTxt.Text = track
+        lodeTxt.Text = ticks
     End Sub
 
     Private Sub lodeTxt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lodeTxt.TextChanged
